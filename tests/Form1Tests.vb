@@ -38,7 +38,7 @@ Public Class Form1Tests
         Using f As New Form1
             f.Zeichen.Text = "A"
             f.Invertiert.Checked = True
-            Assert.Equal("Bin =01111101|Hex =7D|DEZ =125", String.Join("|", f.Bin.Text, f.Hexx.Text, f.Dez.Text))
+            Assert.Equal("Bin =1000001|Hex =41|DEZ =65|Bin =01111101|Hex =7D|DEZ =125", Shown(f))
         End Using
     End Sub
 
