@@ -21,6 +21,8 @@ Public Class Form1
         BinRAW.Text = BinRAW.Text & s4
         DEZRAW.Text = DEZRAW.Text & Asc(Zeichen.Text)
         HEXRAW.Text = HEXRAW.Text & Hex(Asc(Zeichen.Text))
+        ' A code above 127, such as an umlaut, fills 8 bits and leaves no room for a parity bit.
+        If Len(s4) > 7 Then Exit Sub
 
         Dim s As String = s4
         Dim entries As Byte = 0

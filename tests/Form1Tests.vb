@@ -11,6 +11,8 @@ Public Class Form1Tests
             f.Zeichen.Text = "A"
             f.Zeichen.Text = "W"
             Assert.Equal("Bin =1010111|Hex =57|DEZ =87|Bin =10101111|Hex =AF|DEZ =175", Shown(f))
+            f.Zeichen.Text = "Ü"
+            Assert.Equal("Bin =11011100|Hex =DC|DEZ =220|Bin =|Hex =|DEZ =", Shown(f))
         End Using
     End Sub
 
