@@ -24,11 +24,10 @@ Public Class Form1
         ' A code above 127, such as an umlaut, fills 8 bits and leaves no room for a parity bit.
         If Len(s4) > 7 Then Exit Sub
 
-        Dim s As String = s4
         Dim entries As Byte = 0
 
         For i = 1 To 7
-            If Mid(s, i, 1) = 1 Then entries += 1
+            If Mid(s4, i, 1) = 1 Then entries += 1
         Next
 
         Dim IsGerade As Boolean
