@@ -13,59 +13,59 @@ Public Class Form1
         HEXRAW.Text = "Hex ="
         If Zeichen.Text = "" Or Zeichen.Text = " " Then Exit Sub
 
-        Dim s4 As String
+        Dim code As String
         ' The code is padded to 7 bits so the count and the parity position below work on a fixed
         ' width. For example, 'W' gives 1010111 (87).
-        s4 = Convert.ToString(Asc(Zeichen.Text), 2).PadLeft(7, "0"c)
+        code = Convert.ToString(Asc(Zeichen.Text), 2).PadLeft(7, "0"c)
 
-        BinRAW.Text = BinRAW.Text & s4
+        BinRAW.Text = BinRAW.Text & code
         DEZRAW.Text = DEZRAW.Text & Asc(Zeichen.Text)
         HEXRAW.Text = HEXRAW.Text & Hex(Asc(Zeichen.Text))
         ' A code above 127, such as an umlaut, fills 8 bits and leaves no room for a parity bit.
-        If Len(s4) > 7 Then Exit Sub
+        If Len(code) > 7 Then Exit Sub
 
-        Dim entries As Byte = 0
+        Dim ones As Byte = 0
 
         For i = 1 To 7
-            If Mid(s4, i, 1) = 1 Then entries += 1
+            If Mid(code, i, 1) = 1 Then ones += 1
         Next
 
-        Dim IsGerade As Boolean
-        ' IsGerade is True when the count of ones is odd. The bit chosen below makes the total
+        Dim IsOddCount As Boolean
+        ' IsOddCount is True when the count of ones is odd. The bit chosen below makes the total
         ' count of ones even for Gerade and odd otherwise. For 'W' (five ones) with Gerade and
         ' Hinten the result is 10101111, which is 175 or AF.
-        If entries = 1 Or entries = 3 Or entries = 5 Or entries = 7 Then
-            IsGerade = True
+        If ones = 1 Or ones = 3 Or ones = 5 Or ones = 7 Then
+            IsOddCount = True
         Else
-            IsGerade = False
+            IsOddCount = False
         End If
 
-        Dim bita As Byte = 0
-        If Gerade.Checked = True And IsGerade = True Then
-            bita = 1
+        Dim parityBit As Byte = 0
+        If Gerade.Checked = True And IsOddCount = True Then
+            parityBit = 1
         End If
-        If Gerade.Checked = False And IsGerade = False Then
-            bita = 1
+        If Gerade.Checked = False And IsOddCount = False Then
+            parityBit = 1
         End If
         If Hinten.Checked = True Then
-            s4 &= bita
+            code &= parityBit
         Else
-            s4 = bita & s4
+            code = parityBit & code
         End If
         If Invertiert.Checked Then
             ' Inverting all 8 bits keeps the parity, because 8 - k is even exactly when k is.
             For i = 1 To 8
-                If Mid(s4, i, 1) = 0 Then
-                    Mid(s4, i, 1) = 1
+                If Mid(code, i, 1) = 0 Then
+                    Mid(code, i, 1) = 1
                 Else
-                    Mid(s4, i, 1) = 0
+                    Mid(code, i, 1) = 0
                 End If
             Next
         End If
-        Bin.Text = Bin.Text & s4
+        Bin.Text = Bin.Text & code
 
-        Hexx.Text = Hexx.Text & Hex(BitsToByte(s4))
-        Dez.Text = Dez.Text & BitsToByte(s4)
+        Hexx.Text = Hexx.Text & Hex(BitsToByte(code))
+        Dez.Text = Dez.Text & BitsToByte(code)
 
     End Sub
 
