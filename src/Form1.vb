@@ -87,7 +87,7 @@ Public Class Form1
         Next
     End Function
 
-    Private Sub TextBox1_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Zeichen.TextChanged
+    Private Sub Zeichen_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Zeichen.TextChanged
         MakeIt()
     End Sub
 
@@ -107,11 +107,11 @@ Public Class Form1
         MakeIt()
     End Sub
 
-    Private Sub RadioButton2_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NichtInvertiert.CheckedChanged
+    Private Sub NichtInvertiert_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NichtInvertiert.CheckedChanged
         MakeIt()
     End Sub
 
-    Private Sub RadioButton1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Invertiert.CheckedChanged
+    Private Sub Invertiert_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Invertiert.CheckedChanged
         MakeIt()
     End Sub
 End Class
