@@ -70,7 +70,7 @@ Public Class Form1
     End Sub
 
     Public Function BitsToByte(ByVal Bits As String) As Byte
-        If Len(Bits) > 8 Then Err.Raise(6, , "Der Bitstring darf höchstens 8 Zeichen (0 oder 1) enthalten!" & Chr(13) & "(""" & Bits & """)")
+        If Len(Bits) > 8 Then Err.Raise(6, , "Der Bitstring darf höchstens 8 Zeichen (0 oder 1) enthalten!" & vbCr & "(""" & Bits & """)")
         ' Padding on the left does not change the value. After the reversal, position i carries
         ' the weight 2^i.
         If Len(Bits) < 8 Then Bits = StrDup(8 - Len(Bits), "0") & Bits
